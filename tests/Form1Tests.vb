@@ -101,9 +101,8 @@ Public Class Form1Tests
             {"Trailers", GetType(frmTrailers)}, {"VideoClips", GetType(frmVideoClips)}, {"TeleTexto", GetType(TeleTexto)}, {"Chat", GetType(frmChat)}}
         For Each par In ventanas
             Dim f As Form1 = Principal()
-            Dim item As MenuItem = f.mnuPrincipal.MenuItems.Cast(Of MenuItem)().SelectMany(Function(m) m.MenuItems.Cast(Of MenuItem)()).Single(Function(m) m.Text = par.Key)
             Dim antes As Integer = Application.OpenForms.Count
-            item.PerformClick()
+            Opcion(f, par.Key).PerformClick()
             Dim abierta As Form = Application.OpenForms(Application.OpenForms.Count - 1)
             Assert.Equal(antes + 1, Application.OpenForms.Count)
             Assert.IsType(par.Value, abierta)

@@ -23,6 +23,17 @@ Module Ventanas
         Return f
     End Function
 
+    ''' <summary>The main window's menu item with that text.</summary>
+    Function Opcion(ByVal f As Form1, ByVal texto As String) As MenuItem
+        Return f.mnuPrincipal.MenuItems.Cast(Of MenuItem)().SelectMany(Function(m) m.MenuItems.Cast(Of MenuItem)()).Single(Function(m) m.Text = texto)
+    End Function
+
+    ''' <summary>Opens a window from the main window's menu, as the user does.</summary>
+    Function Abrir(Of T As Form)(ByVal texto As String) As T
+        Opcion(Principal(), texto).PerformClick()
+        Return Abierta(Of T)()
+    End Function
+
     ''' <summary>The last window of that type that is open.</summary>
     Function Abierta(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().LastOrDefault()
