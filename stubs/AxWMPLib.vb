@@ -110,7 +110,6 @@ Namespace AxWMPLib
                 RaiseEvent OpenStateChange(Me, New _WMPOCXEvents_OpenStateChangeEvent(MediaAbierta))
                 network.bufferingProgress = 0
                 cargando = True
-                _status = "Conectando"
                 RaiseEvent Buffering(Me, New _WMPOCXEvents_BufferingEvent(True))
                 reloj.Start()
             End Set
