@@ -10,8 +10,7 @@ Partial Public Class Form1
 
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Resolves against the working directory, not the executable's folder.
-        wbControl.Navigate(CurDir() & "/recursos/ayuda/control.html")
+        wbControl.Navigate(My.Application.Info.DirectoryPath & "/recursos/ayuda/control.html")
         lblVolumen.Text = "Volumen: " & WMP.settings.volume
         ' Value outside Minimum..Maximum throws, so the slider range must cover the player's
         ' volume.

@@ -80,7 +80,7 @@ Public Class TeleTexto
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' This handler has no On Error Resume Next, so an error raised by ExecWB is not suppressed
         ' here, unlike in the navigation buttons.
-        wbTeleTexto.ExecWB(SHDocVw.OLECMDID.OLECMDID_PRINT, CType(300, SHDocVw.OLECMDEXECOPT), 300)
+        wbTeleTexto.ExecWB(SHDocVw.OLECMDID.OLECMDID_PRINT, SHDocVw.OLECMDEXECOPT.OLECMDEXECOPT_DODEFAULT, 300)
     End Sub
 
     Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked

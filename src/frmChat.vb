@@ -16,9 +16,7 @@ Public Class frmChat
 #End Region
 
     Private Sub frmChat_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' The path is built from the current working directory at load time, which may not be the
-        ' program's folder.
-        Me.wbChat.Navigate(CurDir() & "/recursos/latv.htm")
+        Me.wbChat.Navigate(My.Application.Info.DirectoryPath & "/recursos/latv.htm")
     End Sub
 
     ''' <summary>

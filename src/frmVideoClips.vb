@@ -84,7 +84,7 @@ Public Class frmVideoClips
             Case 3
                 wbVideoClips.Refresh2()
             Case 5
-                wbVideoClips.ExecWB(SHDocVw.OLECMDID.OLECMDID_PRINT, CType(300, SHDocVw.OLECMDEXECOPT), 300)
+                wbVideoClips.ExecWB(SHDocVw.OLECMDID.OLECMDID_PRINT, SHDocVw.OLECMDEXECOPT.OLECMDEXECOPT_DODEFAULT, 300)
         End Select
 
     End Sub

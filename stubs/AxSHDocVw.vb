@@ -7,6 +7,7 @@ Namespace SHDocVw
         OLECMDID_PRINT = 6
     End Enum
 
+    ''' <summary>The control takes 0 (do default) to 3 (show help) and refuses any other option.</summary>
     Public Enum OLECMDEXECOPT
         OLECMDEXECOPT_DODEFAULT = 0
     End Enum
@@ -85,6 +86,7 @@ Namespace AxSHDocVw
         End Sub
 
         Public Sub ExecWB(ByVal cmdID As SHDocVw.OLECMDID, ByVal cmdexecopt As SHDocVw.OLECMDEXECOPT, Optional ByRef pvaIn As Object = Nothing, Optional ByRef pvaOut As Object = Nothing)
+            If cmdexecopt < 0 OrElse cmdexecopt > 3 Then Throw New ArgumentException("Opción de ejecución no válida.", NameOf(cmdexecopt))
             _LastCommand = cmdID
         End Sub
 

@@ -119,11 +119,17 @@ Public Class VentanasTests
     End Sub
 
     <Fact>
-    Sub Chat_abre_la_pagina_del_chat()
-        Dim c As frmChat = Abrir(Of frmChat)("Chat")
-        Assert.Equal("Chat La_TV", c.Text)
-        Assert.Equal(CurDir() & "/recursos/latv.htm", c.wbChat.LocationURL)
-        Assert.Contains("<title>Chat La_TV</title>", File.ReadAllText(c.wbChat.LocationURL))
+    Sub Chat_abre_la_pagina_del_chat_aunque_se_arranque_desde_otra_carpeta()
+        Dim carpeta As String = CurDir()
+        ChDir(Path.GetTempPath())
+        Try
+            Dim c As frmChat = Abrir(Of frmChat)("Chat")
+            Assert.Equal("Chat La_TV", c.Text)
+            Assert.Equal(carpeta & "/recursos/latv.htm", c.wbChat.LocationURL)
+            Assert.Contains("<title>Chat La_TV</title>", File.ReadAllText(c.wbChat.LocationURL))
+        Finally
+            ChDir(carpeta)
+        End Try
     End Sub
 
     <Fact>
