@@ -1,5 +1,15 @@
+#Region " Imports "
+
+Imports System.IO 'Input-output namespace from I/O
+Imports System.Xml 'XML namespace
+Imports System.Data 'Database namespace
+Imports System.Net.Sockets
 Imports System.Threading
+Imports System.Windows.Forms.AxHost
+Imports WMPLib
 Imports System.Runtime.InteropServices
+
+#End Region
 
 
 Partial Public Class Form1

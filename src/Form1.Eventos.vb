@@ -4,11 +4,6 @@ Imports Microsoft.Win32
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-#Region " Windows Form Designer generated code "
-
-#End Region
-
-
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         wbControl.Navigate(My.Application.Info.DirectoryPath & "/recursos/ayuda/control.html")
         lblVolumen.Text = "Volumen: " & WMP.settings.volume
