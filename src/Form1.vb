@@ -44,13 +44,13 @@ Partial Public Class Form1
     Public Function PlayWav(ByVal fileFullPath As String) As Boolean
         ' Starts at 0 so that a thrown exception or a failed call both make the function return
         ' False.
-        Dim a As Integer = 0
+        Dim result As Integer = 0
         ' A failure to load or bind winmm.dll is swallowed here and reported only as False.
         Try
-            a = PlaySound(fileFullPath, 0, SND_FILENAME)
+            result = PlaySound(fileFullPath, 0, SND_FILENAME)
         Catch c As Exception
         End Try
-        Return a <> 0
+        Return result <> 0
     End Function
 
 #Region " Windows Form Designer generated code "

@@ -17,8 +17,8 @@ Partial Public Class frmRadio
     ''' goes ahead, because e.Cancel is never set here.
     ''' </summary>
     Private Sub frmRadio_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Dim Form As New Form1
-        Form.Show()
+        Dim f As New Form1
+        f.Show()
     End Sub
 
     Private Sub frmRadio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -20,8 +20,8 @@ Public Class frmWebcam
     ''' A new Form1 is created and shown each time this window closes.
     ''' </summary>
     Private Sub frmWebcam_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
-        Dim frmWebcamClose As New Form1
-        frmWebcamClose.Show()
+        Dim f As New Form1
+        f.Show()
     End Sub
 
     ''' <summary>
